@@ -13,7 +13,7 @@ Public Class FrmRoulette
     ' negative net flows). 
     Private Sub btnSimulate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSimulate.Click
 
-        ' Case where the user does not enter an integer as the sample size
+        ' Case where the user does not enter a positive integer as the sample size
         Dim SampleSize As Integer
         Try
             ' CInt rounds a decimal entry, so "2.5" runs 2 samples; only text that cannot convert
@@ -23,6 +23,10 @@ Public Class FrmRoulette
             MsgBox("Enter a number for the number of samples.")
             Exit Sub
         End Try
+        If SampleSize < 1 Then
+            MsgBox("Enter a number greater than zero for the number of samples.")
+            Exit Sub
+        End If
 
         ' Sim results
         Dim moneyTotal As Integer
