@@ -33,7 +33,7 @@ Public Class FrmRoulette
         Dim spinResult As Integer
         Dim totalSpinsToLose As Integer
         ' The final / yields a Double, so 3 runs totalling 100 spins report 33.33... spins.
-        Dim TotalDollarsWon As Integer = 0
+        Dim TotalSpins As Integer = 0
 
         ' Run simulation for the chosen sample of samples
         For i As Integer = 1 To SampleSize
@@ -75,13 +75,13 @@ Public Class FrmRoulette
             lstSpins.Items.Add(totalSpinsToLose)
 
             ' Sums the spins of all simulations together for an average
-            TotalDollarsWon = TotalDollarsWon + totalSpinsToLose
+            TotalSpins = TotalSpins + totalSpinsToLose
         Next
 
         ' Display average number of spins before the player runs out of money
-        ' TotalDollarsWon = total spins in all simulations and SampleSize is the total number of sim runs.
+        ' TotalSpins = total spins in all simulations and SampleSize is the total number of sim runs.
         lblresult.Text = "Using a sample size of " & SampleSize & " and a starting amount of " & _
-            Format(nudStart.Value, "Currency") & ", the player would lose on average after " & TotalDollarsWon / SampleSize & " spins of the wheel."
+            Format(nudStart.Value, "Currency") & ", the player would lose on average after " & TotalSpins / SampleSize & " spins of the wheel."
     End Sub
 
     ' Clears results once the user starts typing in initial starting price
